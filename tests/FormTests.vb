@@ -39,8 +39,7 @@ Public Class FormTests
         Assert.Equal(area.Width - form.Width, form.Left)
         Assert.Equal(area.Height - form.Height, form.Top)
         Assert.Equal("Hora de beber água!", form.LabelBeberAgua.Text)
-        Assert.Equal("Sair", form.SairToolStripMenuItem.Text)
-        Assert.True(form.PTToolStripMenuItem.Checked)
+        Assert.Equal("minutos", form.LabelMinutos.Text)
         Assert.True(form.TimerBeberAgua.Enabled)
         Assert.Equal(1200000, form.TimerBeberAgua.Interval)
     End Sub
