@@ -16,12 +16,11 @@ Public Class FormTests
     End Sub
 
     ' The form as My.Application's start makes it: the default instance, shown.
-    Private Function StartForm() As frmBeberAgua
+    Private Sub StartForm()
         form = My.Forms.frmBeberAgua
         form.Show()
         Application.DoEvents()
-        Return form
-    End Function
+    End Sub
 
     Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {args})
