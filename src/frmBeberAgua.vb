@@ -79,45 +79,45 @@ Public Class frmBeberAgua
     End Sub
 
     Private Sub AlertCatchMe()
-        Dim Step_Renamed, Dx, i As Integer
+        Dim StepSize, Delay, i As Integer
         Dim x, y As Integer
 
         Me.Show()
         Beep()
         TopMost = True
-        Step_Renamed = 10
-        Dx = 5
+        StepSize = 10
+        Delay = 5
 
         x = Me.Left
         y = Me.Top
 
         ' The four loops go up, left, down and right in 10 px steps with 5 ms pauses. DoEvents
         ' lets each position paint.
-        For i = y To 0 Step -1 * Step_Renamed
+        For i = y To 0 Step -1 * StepSize
             Me.Left = x
             Me.Top = i
-            System.Threading.Thread.Sleep(Dx)
+            System.Threading.Thread.Sleep(Delay)
             System.Windows.Forms.Application.DoEvents()
         Next
 
-        For i = x To 0 Step -1 * Step_Renamed
+        For i = x To 0 Step -1 * StepSize
             Me.Left = i
             Me.Top = 0
-            System.Threading.Thread.Sleep(Dx)
+            System.Threading.Thread.Sleep(Delay)
             System.Windows.Forms.Application.DoEvents()
         Next
 
-        For i = 0 To y Step Step_Renamed
+        For i = 0 To y Step StepSize
             Me.Left = 0
             Me.Top = i
-            System.Threading.Thread.Sleep(Dx)
+            System.Threading.Thread.Sleep(Delay)
             System.Windows.Forms.Application.DoEvents()
         Next
 
-        For i = 0 To x Step Step_Renamed
+        For i = 0 To x Step StepSize
             Me.Left = i
             Me.Top = y
-            System.Threading.Thread.Sleep(Dx)
+            System.Threading.Thread.Sleep(Delay)
             System.Windows.Forms.Application.DoEvents()
         Next
 
