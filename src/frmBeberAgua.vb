@@ -150,7 +150,6 @@ Public Class frmBeberAgua
 
     Private Sub AlertNudge()
         Dim x, y As Integer
-        Dim i As Integer
         Dim j As Integer
         Dim MyRandom As Random
 
@@ -160,16 +159,13 @@ Public Class frmBeberAgua
         TopMost = True
         x = Me.Left
         y = Me.Top
-        i = 0
 
         MyRandom = New Random
         For j = 0 To 100
             ' Random.Next excludes the upper bound, so each jolt is 1 to 14 px right and down of
             ' the start.
-            i = MyRandom.Next(x + 1, x + 15)
-            Me.Left = i
-            i = MyRandom.Next(y + 1, y + 15)
-            Me.Top = i
+            Me.Left = MyRandom.Next(x + 1, x + 15)
+            Me.Top = MyRandom.Next(y + 1, y + 15)
             ' This also advances j, so the body runs 51 times, about 1 s at 20 ms each.
             j = j + 1
             System.Threading.Thread.Sleep(20)
@@ -234,7 +230,7 @@ Public Class frmBeberAgua
     Private Sub updateLanguage()
         ' "-1" means no language has been chosen yet. It is replaced once by the system culture
         ' and saved.
-        If My.Settings.Language.ToString = "-1" Then
+        If My.Settings.Language = "-1" Then
             My.Settings.Language = CultureInfo.CurrentCulture.ToString
             My.Settings.Save()
         End If
